@@ -726,11 +726,11 @@ Public Class Form1
         Dim src As String   '検索する語を格納する
         Dim pos As Integer  '検索した位置を格納する
         ' This is read before the text box is replaced below, so it is an offset into the text
-        ' shown before the search, applied to the joined text. Slots are only ever set and never
-        ' cleared, so the joined text is never shorter than what was shown, and the offset stays
-        ' in range for IndexOf. After a match, SelectionStart is the start of that match, so
-        ' searching the same word again finds the same match.
-        sp = TextBox1.SelectionStart        '現在位置を格納
+        ' shown before the search; it is moved below by where that text starts in the joined text.
+        ' After a match, the search starts past it, so searching the same word again finds the
+        ' next match.
+        sp = TextBox1.SelectionStart + TextBox1.SelectionLength        '現在位置を格納
+        Dim shown As String = TextBox1.Text
         ' Cancel returns an empty string just as an empty entry does, so both end the search
         ' below. Passing -1 for both positions leaves the dialog at its default position.
         src = InputBox("検索する語", _
@@ -755,6 +755,7 @@ Public Class Form1
         t(29) & t(30) & t(31) & t(32) & t(33) & t(34) & t(35) & t(36) & _
         t(37) & t(38) & t(39) & t(40) & t(41) & t(42) & t(43) & t(44) & _
         t(45) & t(46) & t(47) & t(48) & t(49) & t(50) & t(51) & t(52) & t(53)
+        sp += TextBox1.Text.IndexOf(shown, StringComparison.Ordinal)
         ' IndexOf with a start index compares using the current culture, not ordinally.
         pos = TextBox1.Text.IndexOf(src, sp)
         '開始位置以降のテキストボックスに入力された値と

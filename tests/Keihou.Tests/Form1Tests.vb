@@ -81,6 +81,16 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub SearchStartsAtTheShownChapterAndASecondSearchFindsTheNextMatch()
+        combo.SelectedIndex = 4
+        combo.SelectedIndex = 3
+        Search("章")
+        Assert.Equal(Chapter("tsuusoku").Length + Chapter("kei").IndexOf("章"), box.SelectionStart)
+        Search("章")
+        Assert.Equal(Chapter("tsuusoku").Length + Chapter("kei").Length + Chapter("kikankeisan").IndexOf("章"), box.SelectionStart)
+    End Sub
+
+    <Fact>
     Public Sub SearchForAWordInNoLoadedChapterSaysSoAndAnEmptyEntryDoesNothing()
         Search("印章")
         Assert.Equal(2, dialogs.Count)
