@@ -94,11 +94,9 @@ Public Class Form1
         sr.Close()
     End sub
 
-    private sub hanzainofuseirutsu()
+    private sub hanzainofuseiritsu()
         Dim asm As System.Reflection.Assembly
         asm = System.Reflection.Assembly.GetExecutingAssembly
-        ' This resource name is spelled differently from the method name. Only the resource name
-        ' has to match the embedded file.
         Dim sr As New System.IO.StreamReader(asm.GetManifestResourceStream("Keihou.hanzainofuseiritsu.txt"), _
             System.Text.Encoding.GetEncoding("shift-jis"))
         t(6)=sr.ReadToEnd
@@ -612,7 +610,7 @@ Public Class Form1
             Case 8
                 Call keinojikou()
             Case 9
-                Call hanzainofuseirutsu()
+                Call hanzainofuseiritsu()
             Case 10
                 Call misuizai()
             Case 11
